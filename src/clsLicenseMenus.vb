@@ -13,6 +13,7 @@ Public Class clsLicenseMenus
 
         'get a reference to the main form for the menu
         VentsimRibbonForm = theMainForm
+        VentsimMainForm = theMainForm
 
         'subscribe to the status change event
         AddHandler LicenseChecker.StatusChanged, AddressOf StatusChangeEvent
@@ -51,6 +52,18 @@ Public Class clsLicenseMenus
 
         'Licence & Set Demo mode disable
         LicenseChecker.FeatureEnabled(LIC_SET_DEMO_MODE)
+    End Sub
+
+    Public Sub TopToolStripMenuItemsClearAll()
+        For Each item As ToolStripItem In VentsimMainForm.MenuStrip1.Items
+            item.Enabled = False
+        Next
+    End Sub
+
+    Public Sub TopToolStripMenuItemsEnableAll()
+        For Each item As ToolStripItem In VentsimMainForm.MenuStrip1.Items
+            item.Enabled = True
+        Next
     End Sub
 
     Public Sub HideAllMenus()
