@@ -1,7 +1,6 @@
 Public Class frmMainForm
 
     Friend EditTools As EditToolWindow
-    Private LicenseMenus As clsLicenseMenus
 
     Private Sub frmMainForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
@@ -9,8 +8,8 @@ Public Class frmMainForm
         EditTools.Show(DockPanel1)
 
         'apply the licence state to the menus
-        LicenseMenus = New clsLicenseMenus(Me)
-        LicenseMenus.Apply()
+        Dim licenseMenus As New clsLicenseMenus(Me)
+        licenseMenus.Apply()
 
     End Sub
 
