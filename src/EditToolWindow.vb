@@ -17,7 +17,7 @@ Public Class EditToolWindow
     End Sub
 
     Public Function IsDisposed() As Boolean
-        Return True
+        Return MyBase.IsDisposed
     End Function
 
 End Class

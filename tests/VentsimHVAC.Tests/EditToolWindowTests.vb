@@ -12,7 +12,7 @@ Public Class EditToolWindowTests
 
             tools.Pane.CloseActiveContent()
             Assert.Equal(DockState.Hidden, tools.DockState)
-            Assert.False(CType(tools, Form).IsDisposed)
+            Assert.False(tools.IsDisposed())
 
             form.EditToolsToolStripMenuItem.PerformClick()
             Assert.Same(tools, form.EditTools)
